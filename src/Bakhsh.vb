@@ -10,7 +10,7 @@ Public Class Bakhsh
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
-        Dim cn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim cn As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cm As New SqlCommand
 
         Dim row As Integer
@@ -45,7 +45,7 @@ Public Class Bakhsh
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
             Exit Sub
         End If
-        Dim cn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim cn As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cm As New SqlCommand
         Dim row As Integer
 
