@@ -179,6 +179,7 @@ Partial Class Bimar
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdBimarDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.FamilyDataGridViewTextBoxColumn, Me.IidDataGridViewTextBoxColumn, Me.TellDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.BimarBindingSource

@@ -11,7 +11,7 @@ Public Class Bimar
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
-        Dim connect As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim connect As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlCommand
         Dim t As Integer
         ' Every one of the six fields is required. Only a completely empty box is rejected, so
@@ -62,7 +62,7 @@ Public Class Bimar
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
             Exit Sub
         End If
-        Dim connect As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim connect As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlCommand
         Dim t As Integer
         connect.Open()

@@ -21,12 +21,15 @@ Partial Class MainForm
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.BakhshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BimarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PezeshkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
@@ -36,6 +39,21 @@ Partial Class MainForm
         '
         Me.BakhshToolStripMenuItem.Name = "BakhshToolStripMenuItem"
         Me.BakhshToolStripMenuItem.Text = "مشخصات بخش"
+        '
+        'BimarToolStripMenuItem
+        '
+        Me.BimarToolStripMenuItem.Name = "BimarToolStripMenuItem"
+        Me.BimarToolStripMenuItem.Text = "مشخصات بیمار"
+        '
+        'PezeshkToolStripMenuItem
+        '
+        Me.PezeshkToolStripMenuItem.Name = "PezeshkToolStripMenuItem"
+        Me.PezeshkToolStripMenuItem.Text = "مشخصات پزشک"
+        '
+        'ServiceToolStripMenuItem
+        '
+        Me.ServiceToolStripMenuItem.Name = "ServiceToolStripMenuItem"
+        Me.ServiceToolStripMenuItem.Text = "سرویس های ارائه شده به بیمار"
         '
         'MainForm
         '
@@ -55,4 +73,7 @@ Partial Class MainForm
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents BakhshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BimarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PezeshkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

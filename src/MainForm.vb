@@ -3,4 +3,16 @@ Public Class MainForm
     Private Sub BakhshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BakhshToolStripMenuItem.Click
         Call New Bakhsh().Show()
     End Sub
+
+    Private Sub BimarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BimarToolStripMenuItem.Click
+        Call New Bimar().Show()
+    End Sub
+
+    Private Sub PezeshkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PezeshkToolStripMenuItem.Click
+        Call New Pezeshk().Show()
+    End Sub
+
+    Private Sub ServiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServiceToolStripMenuItem.Click
+        Call New Service().Show()
+    End Sub
 End Class

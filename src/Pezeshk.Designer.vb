@@ -223,6 +223,7 @@ Partial Class Pezeshk
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdPezeshkDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.FamilyDataGridViewTextBoxColumn, Me.SabegheDataGridViewTextBoxColumn, Me.TakhasosDataGridViewTextBoxColumn, Me.RozeHozorDataGridViewTextBoxColumn, Me.TellDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.PezeshkBindingSource

@@ -9,8 +9,7 @@ Public Class Pezeshk
    
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
         Dim SqlConnection1 As New SqlClient.SqlConnection( _
-            "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated " & _
-            "Security=True;User Instance=True")
+            My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlClient.SqlCommand
 
         ' Only the text boxes are checked. The two combo boxes can still be empty, and then empty
@@ -64,8 +63,7 @@ Public Class Pezeshk
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
         Else
             Dim SqlConnection1 As New SqlClient.SqlConnection( _
-            "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated " & _
-            "Security=True;User Instance=True")
+            My.MySettings.Default.BimarestanConnectionString)
             Dim cmd As New SqlClient.SqlCommand
             Dim i As Integer
             SqlConnection1.Open()

@@ -77,6 +77,7 @@ Partial Class Service
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdServiceDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.ServiceBindingSource

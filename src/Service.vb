@@ -14,7 +14,7 @@ Public Class Service
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
         ' This connection string is repeated in the delete handler; both must name the same
         ' database.
-        Dim cnt As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim cnt As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cm As New SqlCommand
         ' Only an exactly empty name is refused; a name of spaces is inserted.
         If NameTextBox.Text = "" Then
@@ -57,7 +57,7 @@ Public Class Service
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
 
         Else
-            Dim cnt As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+            Dim cnt As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
             Dim cm As New SqlCommand
             cnt.Open()
             cm.Connection = cnt

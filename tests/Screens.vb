@@ -47,13 +47,13 @@ Public MustInherit Class Screens
         Return shown.ToList()
     End Function
 
-    ' Types text into the grid's cell as a user does, then moves to another row, which commits it.
+    ' Types text into the grid's cell as a user does, then leaves the row, which commits it.
     Protected Shared Sub EditCell(grid As DataGridView, row As DataGridViewRow, column As Integer, text As String)
         grid.CurrentCell = row.Cells(column)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
-        grid.CurrentCell = grid.Rows(If(row.Index = 0, 1, 0)).Cells(column)
+        grid.BindingContext(grid.DataSource, grid.DataMember).EndCurrentEdit()
     End Sub
 
     Protected Shared Sub SelectRow(grid As DataGridView, row As DataGridViewRow)
@@ -80,6 +80,35 @@ Public MustInherit Class Screens
             End Using
         End Using
     End Function
+
+    Protected Shared Function Count(table As String, column As String, value As Object) As Integer
+        Return Query("SELECT * FROM " & table & " WHERE " & column & " = @p0", value).Rows.Count
+    End Function
+
+    ' The grid's edit and delete jobs on the row whose column 1 holds name: the name edited in the
+    ' grid is saved by ویرایش, then حذف deletes the selected row.
+    Protected Sub EditAndDelete(form As Form, table As String, name As String)
+        Dim grid = Find(Of DataGridView)(form, "DataGridView1")
+        Dim edited = Unique("edited-")
+        EditCell(grid, RowWith(grid, 1, name), 1, edited)
+        Click(form, "btnUpdate")
+        Assert.Equal(1, Count(table, "name", edited))
+        Assert.Equal(0, Count(table, "name", name))
+
+        SelectRow(grid, RowWith(grid, 1, edited))
+        Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
+        Assert.Equal(0, Count(table, "name", edited))
+        Assert.Null(RowWith(grid, 1, edited))
+    End Sub
+
+    ' An incomplete entry is refused and adds nothing; with no row selected, حذف asks for one.
+    Protected Sub RefusesIncompleteAndUnselected(form As Form, table As String)
+        Dim before = Query("SELECT * FROM " & table).Rows.Count
+        Assert.Equal({"مشخصات خود را کامل وارد نمایید"}, Click(form, "btnInsert"))
+        Assert.Equal(before, Query("SELECT * FROM " & table).Rows.Count)
+        Find(Of DataGridView)(form, "DataGridView1").ClearSelection()
+        Assert.Equal({"شما باید یک ردیف انتخاب کنید"}, Click(form, "btnDelete"))
+    End Sub
 
     Protected Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
