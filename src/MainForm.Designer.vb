@@ -24,12 +24,14 @@ Partial Class MainForm
         Me.BimarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PezeshkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PazireshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ServiceBimarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem, Me.PazireshToolStripMenuItem, Me.ServiceBimarToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
@@ -55,6 +57,16 @@ Partial Class MainForm
         Me.ServiceToolStripMenuItem.Name = "ServiceToolStripMenuItem"
         Me.ServiceToolStripMenuItem.Text = "سرویس های ارائه شده به بیمار"
         '
+        'PazireshToolStripMenuItem
+        '
+        Me.PazireshToolStripMenuItem.Name = "PazireshToolStripMenuItem"
+        Me.PazireshToolStripMenuItem.Text = "پرونده بیمار"
+        '
+        'ServiceBimarToolStripMenuItem
+        '
+        Me.ServiceBimarToolStripMenuItem.Name = "ServiceBimarToolStripMenuItem"
+        Me.ServiceBimarToolStripMenuItem.Text = "سرویس بیماران"
+        '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -76,4 +88,6 @@ Partial Class MainForm
     Friend WithEvents BimarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PezeshkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PazireshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServiceBimarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

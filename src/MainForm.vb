@@ -15,4 +15,12 @@ Public Class MainForm
     Private Sub ServiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServiceToolStripMenuItem.Click
         Call New Service().Show()
     End Sub
+
+    Private Sub PazireshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PazireshToolStripMenuItem.Click
+        Call New Paziresh().Show()
+    End Sub
+
+    Private Sub ServiceBimarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServiceBimarToolStripMenuItem.Click
+        Call New ServiceBimar().Show()
+    End Sub
 End Class

@@ -373,8 +373,7 @@ Partial Class Paziresh
         '
         'SqlConnection2
         '
-        Me.SqlConnection2.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.SqlConnection2.ConnectionString = Global.Bimarestan.My.MySettings.Default.BimarestanConnectionString
         Me.SqlConnection2.FireInfoMessageEventOnUserErrors = False
         '
         'DsPezeshk1
@@ -436,8 +435,7 @@ Partial Class Paziresh
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.SqlConnection1.ConnectionString = Global.Bimarestan.My.MySettings.Default.BimarestanConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'DSbimar1
@@ -453,6 +451,7 @@ Partial Class Paziresh
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdPazireshDataGridViewTextBoxColumn, Me.IdBimarDataGridViewTextBoxColumn, Me.IdPezeshkDataGridViewTextBoxColumn, Me.IdBakhshDataGridViewTextBoxColumn, Me.DatePazireshDataGridViewTextBoxColumn, Me.DateTarkhisDataGridViewTextBoxColumn, Me.NoOtaghDataGridViewTextBoxColumn, Me.NoTakhtDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.PazireshBindingSource

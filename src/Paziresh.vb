@@ -31,7 +31,7 @@ Public Class Paziresh
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
         'conging
-        Dim cnBimar As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim cnBimar As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmBimar As New SqlCommand
 
         'end config
@@ -90,7 +90,7 @@ Public Class Paziresh
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
 
         Else
-            Dim cnPaziresh As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+            Dim cnPaziresh As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
             Dim cmPaziresh As New SqlCommand
             Dim intAffectedRows As Integer
 

@@ -263,8 +263,7 @@ Partial Class ServiceBimar
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.SqlConnection1.ConnectionString = Global.Bimarestan.My.MySettings.Default.BimarestanConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'SqlInsertCommand1
@@ -321,6 +320,7 @@ Partial Class ServiceBimar
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdBimarServiceDataGridViewTextBoxColumn, Me.IdServiceDataGridViewTextBoxColumn, Me.IdBimarDataGridViewTextBoxColumn, Me.HazineDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.BimarServiceBindingSource

@@ -23,7 +23,7 @@ Public Class ServiceBimar
     ''' a selection, since SelectedValue.ToString fails on Nothing.
     ''' </summary>
     Private Sub btnInsert_Click(sender As Object, e As EventArgs) Handles btnInsert.Click
-        Dim con As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim con As New SqlClient.SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlClient.SqlCommand
 
         If Me.HazineTextBox.Text = "" Then
@@ -56,7 +56,7 @@ Public Class ServiceBimar
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
             Exit Sub
         End If
-        Dim con As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrated Security=True;User Instance=True")
+        Dim con As New SqlClient.SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlClient.SqlCommand
         con.Open()
         cmd.Connection = con

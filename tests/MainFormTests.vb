@@ -3,7 +3,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub EachScreenOfTheBuildHasAnItemThatOpensIt()
-        Dim screens = {GetType(Bakhsh), GetType(Bimar), GetType(Pezeshk), GetType(Service)}
+        Dim screens = {GetType(Bakhsh), GetType(Bimar), GetType(Pezeshk), GetType(Service), GetType(Paziresh), GetType(ServiceBimar)}
         Dim main As New MainForm
         main.Show()
         Assert.Equal(screens.Length, main.MainMenuStrip.Items.Count)

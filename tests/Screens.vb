@@ -81,6 +81,12 @@ Public MustInherit Class Screens
         End Using
     End Function
 
+    ' Adds a row straight to the database, for a screen that needs one, and returns its id.
+    Protected Shared Function Add(table As String, key As String, columns As String, ParamArray values() As Object) As Integer
+        Dim names = String.Join(", ", values.Select(Function(v, i) "@p" & i))
+        Return CInt(Query("INSERT INTO " & table & " (" & columns & ") VALUES (" & names & "); SELECT " & key & " FROM " & table & " WHERE " & key & " = SCOPE_IDENTITY()", values).Rows(0)(0))
+    End Function
+
     Protected Shared Function Count(table As String, column As String, value As Object) As Integer
         Return Query("SELECT * FROM " & table & " WHERE " & column & " = @p0", value).Rows.Count
     End Function

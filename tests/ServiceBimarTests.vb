@@ -1,0 +1,33 @@
+Public Class ServiceBimarTests
+    Inherits Screens
+
+    <Fact>
+    Public Sub ServicesGivenToAPatientAreStoredEditedAndDeleted()
+        Dim name = Unique("patient-")
+        Dim patient = Add("Bimar", "idBimar", "name, family, iid, tell", name, "Rostami", 4321, "0912")
+        Dim service = Add("Service", "idService", "name", Unique("service-"))
+        Dim form = Open(Of ServiceBimar)("سرویس بیماران")
+
+        Find(Of ComboBox)(form, "cmbBimar").SelectedValue = patient
+        Assert.Equal({name, "Rostami", "0912", "4321"}, {"Label2", "Label7", "Label6", "Label8"}.Select(Function(label) Find(Of Label)(form, label).Text))
+        Find(Of ComboBox)(form, "cmbService").SelectedValue = service
+        Type(form, "HazineTextBox", "25000")
+        Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
+        Dim sql = "SELECT idService, Hazine FROM Bimar_Service WHERE idBimar = @p0"
+        Assert.Equal({service, "25000"}, Query(sql, patient).Rows(0).ItemArray)
+
+        Dim grid = Find(Of DataGridView)(form, "DataGridView1")
+        EditCell(grid, RowWith(grid, 2, patient), 3, "30000")
+        Click(form, "btnUpdate")
+        Assert.Equal("30000", Query(sql, patient).Rows(0)("Hazine"))
+
+        SelectRow(grid, RowWith(grid, 2, patient))
+        Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
+        Assert.Equal(0, Count("Bimar_Service", "idBimar", patient))
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyCostIsRefusedAndDeleteWantsARow()
+        RefusesIncompleteAndUnselected(Open(Of ServiceBimar)("سرویس بیماران"), "Bimar_Service")
+    End Sub
+End Class
