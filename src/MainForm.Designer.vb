@@ -26,12 +26,15 @@ Partial Class MainForm
         Me.ServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PazireshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ServiceBimarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportDateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportHazineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportParvandeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem, Me.PazireshToolStripMenuItem, Me.ServiceBimarToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem, Me.PazireshToolStripMenuItem, Me.ServiceBimarToolStripMenuItem, Me.ReportDateToolStripMenuItem, Me.ReportHazineToolStripMenuItem, Me.ReportParvandeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
@@ -67,6 +70,21 @@ Partial Class MainForm
         Me.ServiceBimarToolStripMenuItem.Name = "ServiceBimarToolStripMenuItem"
         Me.ServiceBimarToolStripMenuItem.Text = "سرویس بیماران"
         '
+        'ReportDateToolStripMenuItem
+        '
+        Me.ReportDateToolStripMenuItem.Name = "ReportDateToolStripMenuItem"
+        Me.ReportDateToolStripMenuItem.Text = "گزارش بیماران در تاریخ معین"
+        '
+        'ReportHazineToolStripMenuItem
+        '
+        Me.ReportHazineToolStripMenuItem.Name = "ReportHazineToolStripMenuItem"
+        Me.ReportHazineToolStripMenuItem.Text = "گزارش هزینه های بیمار"
+        '
+        'ReportParvandeToolStripMenuItem
+        '
+        Me.ReportParvandeToolStripMenuItem.Name = "ReportParvandeToolStripMenuItem"
+        Me.ReportParvandeToolStripMenuItem.Text = "گزارش از پرونده بیمار"
+        '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -90,4 +108,7 @@ Partial Class MainForm
     Friend WithEvents ServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PazireshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ServiceBimarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportHazineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportParvandeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -23,4 +23,16 @@ Public Class MainForm
     Private Sub ServiceBimarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServiceBimarToolStripMenuItem.Click
         Call New ServiceBimar().Show()
     End Sub
+
+    Private Sub ReportDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportDateToolStripMenuItem.Click
+        Call New ReportDate().Show()
+    End Sub
+
+    Private Sub ReportHazineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportHazineToolStripMenuItem.Click
+        Call New ReportHazine().Show()
+    End Sub
+
+    Private Sub ReportParvandeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportParvandeToolStripMenuItem.Click
+        Call New ReportParvande().Show()
+    End Sub
 End Class

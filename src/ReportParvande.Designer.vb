@@ -90,8 +90,7 @@ Partial Class ReportParvande
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Bimarestan.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.SqlConnection1.ConnectionString = Global.Bimarestan.My.MySettings.Default.BimarestanConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'sdaParvande

@@ -3,7 +3,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub EachScreenOfTheBuildHasAnItemThatOpensIt()
-        Dim screens = {GetType(Bakhsh), GetType(Bimar), GetType(Pezeshk), GetType(Service), GetType(Paziresh), GetType(ServiceBimar)}
+        Dim screens = {GetType(Bakhsh), GetType(Bimar), GetType(Pezeshk), GetType(Service), GetType(Paziresh), GetType(ServiceBimar), GetType(ReportDate), GetType(ReportHazine), GetType(ReportParvande)}
         Dim main As New MainForm
         main.Show()
         Assert.Equal(screens.Length, main.MainMenuStrip.Items.Count)

@@ -87,6 +87,12 @@ Public MustInherit Class Screens
         Return CInt(Query("INSERT INTO " & table & " (" & columns & ") VALUES (" & names & "); SELECT " & key & " FROM " & table & " WHERE " & key & " = SCOPE_IDENTITY()", values).Rows(0)(0))
     End Function
 
+    ' The rows that a report screen's viewer shows.
+    Protected Shared Function ReportRows(form As Form) As DataTable
+        Dim viewer = Find(Of Control)(form, "CrystalReportViewer1")
+        Return CType(viewer.Controls.OfType(Of DataGridView).Single().DataSource, DataTable)
+    End Function
+
     Protected Shared Function Count(table As String, column As String, value As Object) As Integer
         Return Query("SELECT * FROM " & table & " WHERE " & column & " = @p0", value).Rows.Count
     End Function
