@@ -35,6 +35,7 @@ Partial Class MainForm
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BakhshToolStripMenuItem, Me.BimarToolStripMenuItem, Me.PezeshkToolStripMenuItem, Me.ServiceToolStripMenuItem, Me.PazireshToolStripMenuItem, Me.ServiceBimarToolStripMenuItem, Me.ReportDateToolStripMenuItem, Me.ReportHazineToolStripMenuItem, Me.ReportParvandeToolStripMenuItem})
+        Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
