@@ -21,7 +21,7 @@ Public Class ReportTests
         Find(Of DateTimePicker)(form, "DateTimePickerAZ").Value = New Date(2031, 1, 25)
         Find(Of DateTimePicker)(form, "DateTimePickerTA").Value = New Date(2031, 2, 10)
         Click(form, "Button1")
-        Dim rows = ReportRows(form).Select("namebimar LIKE 'inside-%' OR namebimar LIKE 'outside-%'")
+        Dim rows = ReportRows(form).Select("namebimar IN ('" & inside & " Rostami', '" & outside & " Rostami')")
         Assert.Equal({inside & " Rostami"}, rows.Select(Function(r) CStr(r("namebimar"))).Distinct())
         Assert.Equal({"Blood test", "Xray"}, rows.Select(Function(r) CStr(r("nameservice"))).OrderBy(Function(n) n))
         Assert.Equal(350, rows.Sum(Function(r) CInt(r("Hazine"))))
