@@ -62,7 +62,16 @@ Class Session
                         Dim skip = BitConverter.ToInt32(payload, 0)
                         Send(Execute(Encoding.Unicode.GetString(payload, skip, payload.Length - skip), Nothing, False))
                     Case 3
-                        Send(Rpc(payload))
+                        Dim answer As Byte()
+                        Try
+                            answer = Rpc(payload)
+                        Catch ex As NotSupportedException
+                            Dim w As New Tokens
+                            w.Fail(ex.Message, 16)
+                            w.Done(&HFE, 2, 0, 0)
+                            answer = w.ToArray()
+                        End Try
+                        Send(answer)
                     Case 6 ' attention
                         Dim w As New Tokens
                         w.Done(&HFD, &H20, 0, 0)
@@ -75,6 +84,8 @@ Class Session
                 End Select
             Loop
         Catch ex As IOException
+        Catch ex As Exception
+            Console.WriteLine("A session ended on an error: " & ex.Message)
         Finally
             If pg IsNot Nothing Then pg.Dispose()
             client.Close()
