@@ -55,7 +55,7 @@ Public Class Bakhsh
         cm.CommandText = "DELETE FROM Bakhsh" & vbNewLine & _
                          "WHERE(idBakhsh = @idBakhsh ) "
         ' Cells(0) is the idBakhsh column, first in the grid's column order.
-        cm.Parameters.AddWithValue("@idBakhsh", Me.DataGridView1.CurrentRow.Cells(0).Value)
+        cm.Parameters.AddWithValue("@idBakhsh", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
 
         row = cm.ExecuteNonQuery
         If row > 0 Then

@@ -71,7 +71,7 @@ Public Class Bimar
                           "WHERE(idBimar = @idBimar ) "
         ' Cells(0) is the idBimar column only while the designer keeps it first. Reordering the
         ' columns would pass a different value here.
-        cmd.Parameters.AddWithValue("@idBimar", DataGridView1.CurrentRow.Cells(0).Value)
+        cmd.Parameters.AddWithValue("@idBimar", DataGridView1.SelectedRows(0).Cells(0).Value)
         t = cmd.ExecuteNonQuery
         If t > 0 Then
             MessageBox.Show("اطلاعات با موفقیت حذف شد")

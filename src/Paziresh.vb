@@ -101,7 +101,7 @@ Public Class Paziresh
             cmPaziresh.CommandText = "DELETE FROM Paziresh" & vbCrLf & "WHERE(idPaziresh = @idPaziresh ) "
             ' Cell 0 is the idPaziresh column, the first one added to the grid, so reordering the
             ' grid's columns changes which value the delete uses.
-            cmPaziresh.Parameters.AddWithValue("@idPaziresh", DataGridView1.CurrentRow.Cells(0).Value)
+            cmPaziresh.Parameters.AddWithValue("@idPaziresh", DataGridView1.SelectedRows(0).Cells(0).Value)
             'execute cmd
             intAffectedRows = cmPaziresh.ExecuteNonQuery()
             If intAffectedRows > 0 Then

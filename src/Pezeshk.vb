@@ -71,7 +71,7 @@ Public Class Pezeshk
             cmd.CommandText = "DELETE FROM Pezeshk" & vbCrLf & "WHERE(idPezeshk =@idPezeshk ) "
             ' Cells(0) is idPezeshk because that column is added to the grid first. Reordering the
             ' columns changes which value is used as the key.
-            cmd.Parameters.AddWithValue("@idPezeshk", DataGridView1.CurrentRow.Cells(0).Value)
+            cmd.Parameters.AddWithValue("@idPezeshk", DataGridView1.SelectedRows(0).Cells(0).Value)
             i = cmd.ExecuteNonQuery
             If i > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")

@@ -65,7 +65,7 @@ Public Class Service
             "WHERE(idService = @idService ) "
             ' Cells(0) is the read-only idService column because it is added to the grid first, so
             ' reordering the columns changes which value the delete uses.
-            cm.Parameters.AddWithValue("@idService", DataGridView1.CurrentRow.Cells(0).Value)
+            cm.Parameters.AddWithValue("@idService", DataGridView1.SelectedRows(0).Cells(0).Value)
             Dim RowAffected As Integer
             RowAffected = cm.ExecuteNonQuery()
             If RowAffected > 0 Then

@@ -64,7 +64,7 @@ Public Class ServiceBimar
                 "WHERE(idBimarService = @idBimarService ) " '---یک ردیف از جدول حذف می شود
         ' Cells(0) is the idBimarService column because it is first in the grid's column list.
         ' Reordering the columns would change which id is deleted.
-        cmd.Parameters.AddWithValue("@idBimarService", Me.DataGridView1.CurrentRow.Cells(0).Value)
+        cmd.Parameters.AddWithValue("@idBimarService", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
         Dim r As Integer = cmd.ExecuteNonQuery
 
         If r > 0 Then MessageBox.Show("اطلاعات با موفقیت حذف شد")

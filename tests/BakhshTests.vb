@@ -1,8 +1,9 @@
-Public Class BakhshTests
+﻿Public Class BakhshTests
     Inherits Screens
 
     <Fact>
     Public Sub WardsAreAddedEditedAndDeleted()
+        Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
         Dim form = Open(Of Bakhsh)("مشخصات بخش")
         Dim name = Unique("ward-")
         Type(form, "NameTextBox", name)

@@ -1,8 +1,9 @@
-Public Class BimarTests
+﻿Public Class BimarTests
     Inherits Screens
 
     <Fact>
     Public Sub PatientsAreAddedEditedAndDeleted()
+        Add("Bimar", "idBimar", "name", Unique("patient-"))
         Dim form = Open(Of Bimar)("مشخصات بیمار")
         Dim name = Unique("patient-")
         Type(form, "NameTextBox", name)

@@ -1,4 +1,4 @@
-Public Class PazireshTests
+﻿Public Class PazireshTests
     Inherits Screens
 
     <Fact>
@@ -7,6 +7,7 @@ Public Class PazireshTests
         Dim patient = Add("Bimar", "idBimar", "name, family, iid, tell", name, "Rostami", 4321, "0912")
         Dim doctor = Add("Pezeshk", "idPezeshk", "name, family", doctorName, "Ahmadi")
         Dim ward = Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
+        Add("Paziresh", "idPaziresh", "idBakhsh", ward)
         Dim form = Open(Of Paziresh)("پرونده بیمار")
 
         Find(Of ComboBox)(form, "cmbBimar").SelectedValue = patient
@@ -28,9 +29,10 @@ Public Class PazireshTests
         Click(form, "btnUpdate")
         Assert.Equal("14", Query(sql, patient).Rows(0)("NoOtagh"))
 
-        SelectRow(grid, RowWith(grid, 1, patient))
+        Dim other = SelectRow(grid, RowWith(grid, 1, patient))
         Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
         Assert.Equal(0, Count("Paziresh", "idBimar", patient))
+        Assert.Equal(1, Count("Paziresh", "idPaziresh", other))
     End Sub
 
     <Fact>

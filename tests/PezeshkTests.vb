@@ -1,8 +1,9 @@
-Public Class PezeshkTests
+﻿Public Class PezeshkTests
     Inherits Screens
 
     <Fact>
     Public Sub DoctorsAreAddedWithSpecialtyAndDayEditedAndDeleted()
+        Add("Pezeshk", "idPezeshk", "name", Unique("doctor-"))
         Dim form = Open(Of Pezeshk)("مشخصات پزشک")
         Dim name = Unique("doctor-")
         Type(form, "NameTextBox", name)

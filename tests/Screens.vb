@@ -1,4 +1,4 @@
-Imports System.Data.SqlClient
+﻿Imports System.Data.SqlClient
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -56,10 +56,15 @@ Public MustInherit Class Screens
         grid.BindingContext(grid.DataSource, grid.DataMember).EndCurrentEdit()
     End Sub
 
-    Protected Shared Sub SelectRow(grid As DataGridView, row As DataGridViewRow)
-        grid.CurrentCell = row.Cells(0)
+    ' Selects row as a click on its header does under Mono: the current cell stays on another
+    ' row, a cell of which was clicked first. Returns that other row's id (column 0).
+    Protected Shared Function SelectRow(grid As DataGridView, row As DataGridViewRow) As Object
+        Dim other = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r IsNot row)
+        grid.CurrentCell = other.Cells(0)
+        grid.ClearSelection()
         row.Selected = True
-    End Sub
+        Return other.Cells(0).Value
+    End Function
 
     Protected Shared Function RowWith(grid As DataGridView, column As Integer, value As Object) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).SingleOrDefault(Function(r) Equals(r.Cells(column).Value, value))
@@ -98,7 +103,7 @@ Public MustInherit Class Screens
     End Function
 
     ' The grid's edit and delete jobs on the row whose column 1 holds name: the name edited in the
-    ' grid is saved by ویرایش, then حذف deletes the selected row.
+    ' grid is saved by ویرایش, then حذف deletes the selected row and leaves the current cell's.
     Protected Sub EditAndDelete(form As Form, table As String, name As String)
         Dim grid = Find(Of DataGridView)(form, "DataGridView1")
         Dim edited = Unique("edited-")
@@ -107,10 +112,11 @@ Public MustInherit Class Screens
         Assert.Equal(1, Count(table, "name", edited))
         Assert.Equal(0, Count(table, "name", name))
 
-        SelectRow(grid, RowWith(grid, 1, edited))
+        Dim other = SelectRow(grid, RowWith(grid, 1, edited))
         Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
         Assert.Equal(0, Count(table, "name", edited))
         Assert.Null(RowWith(grid, 1, edited))
+        Assert.NotNull(RowWith(grid, 0, other))
     End Sub
 
     ' An incomplete entry is refused and adds nothing; with no row selected, حذف asks for one.

@@ -1,4 +1,4 @@
-Public Class ServiceBimarTests
+﻿Public Class ServiceBimarTests
     Inherits Screens
 
     <Fact>
@@ -6,6 +6,7 @@ Public Class ServiceBimarTests
         Dim name = Unique("patient-")
         Dim patient = Add("Bimar", "idBimar", "name, family, iid, tell", name, "Rostami", 4321, "0912")
         Dim service = Add("Service", "idService", "name", Unique("service-"))
+        Add("Bimar_Service", "idBimarService", "idService", service)
         Dim form = Open(Of ServiceBimar)("سرویس بیماران")
 
         Find(Of ComboBox)(form, "cmbBimar").SelectedValue = patient
@@ -21,9 +22,10 @@ Public Class ServiceBimarTests
         Click(form, "btnUpdate")
         Assert.Equal("30000", Query(sql, patient).Rows(0)("Hazine"))
 
-        SelectRow(grid, RowWith(grid, 2, patient))
+        Dim other = SelectRow(grid, RowWith(grid, 2, patient))
         Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
         Assert.Equal(0, Count("Bimar_Service", "idBimar", patient))
+        Assert.Equal(1, Count("Bimar_Service", "idBimarService", other))
     End Sub
 
     <Fact>

@@ -1,8 +1,9 @@
-Public Class ServiceTests
+﻿Public Class ServiceTests
     Inherits Screens
 
     <Fact>
     Public Sub ServicesAreAddedEditedAndDeleted()
+        Add("Service", "idService", "name", Unique("service-"))
         Dim form = Open(Of Service)("سرویس های ارائه شده به بیمار")
         Dim name = Unique("service-")
         Type(form, "NameTextBox", name)
