@@ -1,4 +1,4 @@
-﻿Public Class BakhshTests
+Public Class BakhshTests
     Inherits Screens
 
     <Fact>

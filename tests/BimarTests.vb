@@ -1,4 +1,4 @@
-﻿Public Class BimarTests
+Public Class BimarTests
     Inherits Screens
 
     <Fact>

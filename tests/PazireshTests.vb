@@ -1,4 +1,4 @@
-﻿Public Class PazireshTests
+Public Class PazireshTests
     Inherits Screens
 
     <Fact>

@@ -1,4 +1,4 @@
-﻿Public Class PezeshkTests
+Public Class PezeshkTests
     Inherits Screens
 
     <Fact>

@@ -1,4 +1,4 @@
-﻿Public Class ServiceBimarTests
+Public Class ServiceBimarTests
     Inherits Screens
 
     <Fact>

@@ -1,4 +1,4 @@
-﻿Public Class ServiceTests
+Public Class ServiceTests
     Inherits Screens
 
     <Fact>
