@@ -17,18 +17,25 @@ Public Class Bakhsh
         ' Only an empty name is refused; a name of spaces alone passes.
         If Me.NameTextBox.Text = "" Then
             MessageBox.Show("مشخصات خود را کامل وارد نمایید")
+            Exit Sub
         Else
-            cn.Open()
-            cm.Connection = cn
-            cm.CommandText = " INSERT INTO Bakhsh (name)" & vbNewLine & _
-                             " VALUES(@name)"
-            cm.Parameters.AddWithValue("@name", Me.NameTextBox.Text)
+            Try
+                cn.Open()
+                cm.Connection = cn
+                cm.CommandText = " INSERT INTO Bakhsh (name)" & vbNewLine & _
+                                 " VALUES(@name)"
+                cm.Parameters.AddWithValue("@name", Me.NameTextBox.Text)
 
-            row = cm.ExecuteNonQuery()
-            If row > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-            End If
-            cn.Close()
+                row = cm.ExecuteNonQuery()
+                If row > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+                End If
+            Catch ex As SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                cn.Close()
+            End Try
         End If
         ' Refill so the grid shows the new row with its database id. ClearBeforeFill empties the
         ' table first, so grid edits not yet saved with the edit button are lost.
@@ -36,8 +43,14 @@ Public Class Bakhsh
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        ' Writes the grid's added, changed and deleted rows back to the database.
-        Me.BakhshTableAdapter.Update(Me.BimarestanDataSet.Bakhsh)
+        ' Writes the grid's added, changed and deleted rows back to the database, the row still
+        ' in edit included.
+        Me.BakhshBindingSource.EndEdit()
+        Try
+            Me.BakhshTableAdapter.Update(Me.BimarestanDataSet.Bakhsh)
+        Catch ex As SqlException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -50,18 +63,24 @@ Public Class Bakhsh
         Dim row As Integer
 
 
-        cn.Open()
-        cm.Connection = cn
-        cm.CommandText = "DELETE FROM Bakhsh" & vbNewLine & _
-                         "WHERE(idBakhsh = @idBakhsh ) "
-        ' Cells(0) is the idBakhsh column, first in the grid's column order.
-        cm.Parameters.AddWithValue("@idBakhsh", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
+        Try
+            cn.Open()
+            cm.Connection = cn
+            cm.CommandText = "DELETE FROM Bakhsh" & vbNewLine & _
+                             "WHERE(idBakhsh = @idBakhsh ) "
+            ' Cells(0) is the idBakhsh column, first in the grid's column order.
+            cm.Parameters.AddWithValue("@idBakhsh", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
 
-        row = cm.ExecuteNonQuery
-        If row > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت حذف شد")
-        End If
-        cn.Close()
+            row = cm.ExecuteNonQuery
+            If row > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            End If
+        Catch ex As SqlException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            cn.Close()
+        End Try
         Me.BakhshTableAdapter.Fill(Me.BimarestanDataSet.Bakhsh)
     End Sub
 End Class

@@ -38,34 +38,41 @@ Public Class Paziresh
         If NoOtaghTextBox.Text = "" OrElse NoTakhtTextBox.Text = "" Then
             ' Only room and bed numbers are checked here.
             MessageBox.Show("مشخصات خود را کامل وارد نمایید")
+            Exit Sub
         Else
 
             'Start insert
             Dim intAffectedRows As Integer
 
-            cnBimar.Open()
-            'set command
-            cmBimar.Connection = cnBimar
-            cmBimar.CommandText = " INSERT INTO Paziresh(idBimar, idPezeshk, idBakhsh, datePaziresh, dateTarkhis, NoOtagh, NoTakht)" & vbCrLf & _
-            " VALUES(@idBimar, @idPezeshk, @idBakhsh, @datePaziresh, @dateTarkhis, @NoOtagh, @NoTakht)"
-            ' Needs a patient, doctor and ward selected, since SelectedValue is Nothing on an
-            ' empty combo.
-            cmBimar.Parameters.AddWithValue("@idBimar", cmbBimar.SelectedValue.ToString)
-            cmBimar.Parameters.AddWithValue("@idPezeshk", cmbPezeshk.SelectedValue.ToString)
-            cmBimar.Parameters.AddWithValue("@idBakhsh", cmbBakhsh.SelectedValue.ToString)
-            ' The picker's display text is sent, not its Value, so SQL Server must convert the
-            ' formatted string.
-            cmBimar.Parameters.AddWithValue("@datePaziresh", DatePazireshDateTimePicker.Text)
-            cmBimar.Parameters.AddWithValue("@dateTarkhis", DateTarkhisDateTimePicker.Text)
-            cmBimar.Parameters.AddWithValue("@NoOtagh", NoOtaghTextBox.Text)
-            cmBimar.Parameters.AddWithValue("@NoTakht", NoTakhtTextBox.Text)
-            'execute command
-            intAffectedRows = cmBimar.ExecuteNonQuery()
-            If intAffectedRows > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-            End If
-            'close connection
-            cnBimar.Close()
+            Try
+                cnBimar.Open()
+                'set command
+                cmBimar.Connection = cnBimar
+                cmBimar.CommandText = " INSERT INTO Paziresh(idBimar, idPezeshk, idBakhsh, datePaziresh, dateTarkhis, NoOtagh, NoTakht)" & vbCrLf & _
+                " VALUES(@idBimar, @idPezeshk, @idBakhsh, @datePaziresh, @dateTarkhis, @NoOtagh, @NoTakht)"
+                ' Needs a patient, doctor and ward selected, since SelectedValue is Nothing on an
+                ' empty combo.
+                cmBimar.Parameters.AddWithValue("@idBimar", cmbBimar.SelectedValue.ToString)
+                cmBimar.Parameters.AddWithValue("@idPezeshk", cmbPezeshk.SelectedValue.ToString)
+                cmBimar.Parameters.AddWithValue("@idBakhsh", cmbBakhsh.SelectedValue.ToString)
+                ' The pickers' dates are sent, not their display text, which SQL Server can't read in
+                ' every culture; the time of day, which the pickers don't show, is left out.
+                cmBimar.Parameters.AddWithValue("@datePaziresh", DatePazireshDateTimePicker.Value.Date)
+                cmBimar.Parameters.AddWithValue("@dateTarkhis", DateTarkhisDateTimePicker.Value.Date)
+                cmBimar.Parameters.AddWithValue("@NoOtagh", NoOtaghTextBox.Text)
+                cmBimar.Parameters.AddWithValue("@NoTakht", NoTakhtTextBox.Text)
+                'execute command
+                intAffectedRows = cmBimar.ExecuteNonQuery()
+                If intAffectedRows > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+                End If
+            Catch ex As SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                'close connection
+                cnBimar.Close()
+            End Try
             'end insert
         End If
 
@@ -79,8 +86,13 @@ Public Class Paziresh
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-
-        Me.PazireshTableAdapter.Update(Me.BimarestanDataSet.Paziresh)
+        ' The row still in edit is ended first, so that its change is saved too.
+        Me.PazireshBindingSource.EndEdit()
+        Try
+            Me.PazireshTableAdapter.Update(Me.BimarestanDataSet.Paziresh)
+        Catch ex As SqlException
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
@@ -94,21 +106,27 @@ Public Class Paziresh
             Dim cmPaziresh As New SqlCommand
             Dim intAffectedRows As Integer
 
-            'open connec
-            cnPaziresh.Open()
-            'set cmd
-            cmPaziresh.Connection = cnPaziresh
-            cmPaziresh.CommandText = "DELETE FROM Paziresh" & vbCrLf & "WHERE(idPaziresh = @idPaziresh ) "
-            ' Cell 0 is the idPaziresh column, the first one added to the grid, so reordering the
-            ' grid's columns changes which value the delete uses.
-            cmPaziresh.Parameters.AddWithValue("@idPaziresh", DataGridView1.SelectedRows(0).Cells(0).Value)
-            'execute cmd
-            intAffectedRows = cmPaziresh.ExecuteNonQuery()
-            If intAffectedRows > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت حذف شد")
-            End If
-            'close connec
-            cnPaziresh.Close()
+            Try
+                'open connec
+                cnPaziresh.Open()
+                'set cmd
+                cmPaziresh.Connection = cnPaziresh
+                cmPaziresh.CommandText = "DELETE FROM Paziresh" & vbCrLf & "WHERE(idPaziresh = @idPaziresh ) "
+                ' Cell 0 is the idPaziresh column, the first one added to the grid, so reordering the
+                ' grid's columns changes which value the delete uses.
+                cmPaziresh.Parameters.AddWithValue("@idPaziresh", DataGridView1.SelectedRows(0).Cells(0).Value)
+                'execute cmd
+                intAffectedRows = cmPaziresh.ExecuteNonQuery()
+                If intAffectedRows > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت حذف شد")
+                End If
+            Catch ex As SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                'close connec
+                cnPaziresh.Close()
+            End Try
 
             ' Refilled because the delete went around the table adapter.
             Me.PazireshTableAdapter.Fill(Me.BimarestanDataSet.Paziresh)

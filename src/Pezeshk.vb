@@ -17,29 +17,36 @@ Public Class Pezeshk
         If NameTextBox.Text = "" OrElse FamilyTextBox.Text = "" OrElse TellTextBox.Text = "" _
         OrElse AddressTextBox.Text = "" OrElse SabegheTextBox.Text = "" OrElse CommentTextBox.Text = "" Then
             MessageBox.Show("مشخصات خود را کامل وارد نمایید")
+            Exit Sub
         Else
             Dim i As Integer
-            SqlConnection1.Open()
-            cmd.Connection = SqlConnection1
+            Try
+                SqlConnection1.Open()
+                cmd.Connection = SqlConnection1
 
-            cmd.CommandText = "INSERT INTO Pezeshk (name, family, sabeghe, takhasos, RozeHozor, tell, address, comment)" & vbCrLf & _
-                              " VALUES(@name,@family,@sabeghe,@takhasos,@RozeHozor,@tell,@address,@comment)"
-            cmd.Parameters.AddWithValue("@name", NameTextBox.Text)
-            cmd.Parameters.AddWithValue("@family", FamilyTextBox.Text)
-            cmd.Parameters.AddWithValue("@sabeghe", SabegheTextBox.Text)
-            cmd.Parameters.AddWithValue("@takhasos", cmbTakhasos.Text)
-            cmd.Parameters.AddWithValue("@RozeHozor", cmbRozeHozor.Text)
-            cmd.Parameters.AddWithValue("@tell", TellTextBox.Text)
-            cmd.Parameters.AddWithValue("@address", AddressTextBox.Text)
-            cmd.Parameters.AddWithValue("@comment", CommentTextBox.Text)
-            i = cmd.ExecuteNonQuery
-            If i > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-            End If
-            SqlConnection1.Close()
+                cmd.CommandText = "INSERT INTO Pezeshk (name, family, sabeghe, takhasos, RozeHozor, tell, address, comment)" & vbCrLf & _
+                                  " VALUES(@name,@family,@sabeghe,@takhasos,@RozeHozor,@tell,@address,@comment)"
+                cmd.Parameters.AddWithValue("@name", NameTextBox.Text)
+                cmd.Parameters.AddWithValue("@family", FamilyTextBox.Text)
+                cmd.Parameters.AddWithValue("@sabeghe", SabegheTextBox.Text)
+                cmd.Parameters.AddWithValue("@takhasos", cmbTakhasos.Text)
+                cmd.Parameters.AddWithValue("@RozeHozor", cmbRozeHozor.Text)
+                cmd.Parameters.AddWithValue("@tell", TellTextBox.Text)
+                cmd.Parameters.AddWithValue("@address", AddressTextBox.Text)
+                cmd.Parameters.AddWithValue("@comment", CommentTextBox.Text)
+                i = cmd.ExecuteNonQuery
+                If i > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+                End If
+            Catch ex As SqlClient.SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                SqlConnection1.Close()
+            End Try
         End If
 
-        ' This runs even when the check above fails, so a rejected entry is also cleared.
+        ' The boxes are cleared once the doctor is stored.
         NameTextBox.Text = ""
         FamilyTextBox.Text = ""
         TellTextBox.Text = ""
@@ -66,17 +73,23 @@ Public Class Pezeshk
             My.MySettings.Default.BimarestanConnectionString)
             Dim cmd As New SqlClient.SqlCommand
             Dim i As Integer
-            SqlConnection1.Open()
-            cmd.Connection = SqlConnection1
-            cmd.CommandText = "DELETE FROM Pezeshk" & vbCrLf & "WHERE(idPezeshk =@idPezeshk ) "
-            ' Cells(0) is idPezeshk because that column is added to the grid first. Reordering the
-            ' columns changes which value is used as the key.
-            cmd.Parameters.AddWithValue("@idPezeshk", DataGridView1.SelectedRows(0).Cells(0).Value)
-            i = cmd.ExecuteNonQuery
-            If i > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت حذف شد")
-            End If
-            SqlConnection1.Close()
+            Try
+                SqlConnection1.Open()
+                cmd.Connection = SqlConnection1
+                cmd.CommandText = "DELETE FROM Pezeshk" & vbCrLf & "WHERE(idPezeshk =@idPezeshk ) "
+                ' Cells(0) is idPezeshk because that column is added to the grid first. Reordering the
+                ' columns changes which value is used as the key.
+                cmd.Parameters.AddWithValue("@idPezeshk", DataGridView1.SelectedRows(0).Cells(0).Value)
+                i = cmd.ExecuteNonQuery
+                If i > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت حذف شد")
+                End If
+            Catch ex As SqlClient.SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                SqlConnection1.Close()
+            End Try
 
             PezeshkTableAdapter.Fill(Me.BimarestanDataSet.Pezeshk)
 
@@ -85,9 +98,14 @@ Public Class Pezeshk
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        ' This saves only edits made in the grid's dataset rows. Inserts and deletes were already
-        ' written by the direct commands.
-        PezeshkTableAdapter.Update(Me.BimarestanDataSet.Pezeshk)
+        ' This saves only edits made in the grid's dataset rows, the row still in edit included.
+        ' Inserts and deletes were already written by the direct commands.
+        PezeshkBindingSource.EndEdit()
+        Try
+            PezeshkTableAdapter.Update(Me.BimarestanDataSet.Pezeshk)
+        Catch ex As SqlClient.SqlException
+            MessageBox.Show(ex.Message)
+        End Try
       
     End Sub    
 

@@ -28,27 +28,40 @@ Public Class ServiceBimar
 
         If Me.HazineTextBox.Text = "" Then
             MessageBox.Show("مشخصات خود را کامل وارد نمایید")
+            Exit Sub
         Else
-            con.Open()
-            cmd.Connection = con
-            cmd.CommandText = "INSERT INTO Bimar_Service(idService, idBimar, Hazine)" & vbCrLf & " VALUES(@idService, @idBimar, @Hazine)"
-            cmd.Parameters.AddWithValue("@idService", Me.cmbService.SelectedValue.ToString())
-            cmd.Parameters.AddWithValue("@idBimar", Me.cmbBimar.SelectedValue.ToString)
-            cmd.Parameters.AddWithValue("@Hazine", HazineTextBox.Text)
-            Dim r As Integer = cmd.ExecuteNonQuery()
+            Try
+                con.Open()
+                cmd.Connection = con
+                cmd.CommandText = "INSERT INTO Bimar_Service(idService, idBimar, Hazine)" & vbCrLf & " VALUES(@idService, @idBimar, @Hazine)"
+                cmd.Parameters.AddWithValue("@idService", Me.cmbService.SelectedValue.ToString())
+                cmd.Parameters.AddWithValue("@idBimar", Me.cmbBimar.SelectedValue.ToString)
+                cmd.Parameters.AddWithValue("@Hazine", HazineTextBox.Text)
+                Dim r As Integer = cmd.ExecuteNonQuery()
 
-            If r > 0 Then MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+                If r > 0 Then MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
 
-            con.Close()
+            Catch ex As SqlClient.SqlException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
         End If
-        ' Runs even when the check fails. Refilling replaces the grid's rows (ClearBeforeFill is
+        ' Runs once the service is stored. Refilling replaces the grid's rows (ClearBeforeFill is
         ' True), so grid edits not yet saved with btnUpdate are lost.
         HazineTextBox.Text = ""
         Me.Bimar_ServiceTableAdapter.Fill(Me.BimarestanDataSet.Bimar_Service)
     End Sub
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
-        Bimar_ServiceTableAdapter.Update(BimarestanDataSet.Bimar_Service)
+        ' The row still in edit is ended first, so that its change is saved too.
+        BimarServiceBindingSource.EndEdit()
+        Try
+            Bimar_ServiceTableAdapter.Update(BimarestanDataSet.Bimar_Service)
+        Catch ex As SqlClient.SqlException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
@@ -58,18 +71,24 @@ Public Class ServiceBimar
         End If
         Dim con As New SqlClient.SqlConnection(My.MySettings.Default.BimarestanConnectionString)
         Dim cmd As New SqlClient.SqlCommand
-        con.Open()
-        cmd.Connection = con
-        cmd.CommandText = "DELETE FROM Bimar_Service" & vbCrLf & _
-                "WHERE(idBimarService = @idBimarService ) " '---یک ردیف از جدول حذف می شود
-        ' Cells(0) is the idBimarService column because it is first in the grid's column list.
-        ' Reordering the columns would change which id is deleted.
-        cmd.Parameters.AddWithValue("@idBimarService", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
-        Dim r As Integer = cmd.ExecuteNonQuery
+        Try
+            con.Open()
+            cmd.Connection = con
+            cmd.CommandText = "DELETE FROM Bimar_Service" & vbCrLf & _
+                    "WHERE(idBimarService = @idBimarService ) " '---یک ردیف از جدول حذف می شود
+            ' Cells(0) is the idBimarService column because it is first in the grid's column list.
+            ' Reordering the columns would change which id is deleted.
+            cmd.Parameters.AddWithValue("@idBimarService", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
+            Dim r As Integer = cmd.ExecuteNonQuery
 
-        If r > 0 Then MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            If r > 0 Then MessageBox.Show("اطلاعات با موفقیت حذف شد")
 
-        con.Close()
+        Catch ex As SqlClient.SqlException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
+        End Try
         Me.Bimar_ServiceTableAdapter.Fill(Me.BimarestanDataSet.Bimar_Service)
     End Sub
 End Class

@@ -20,4 +20,15 @@ Public Class BakhshTests
     Public Sub AnEmptyNameIsRefusedAndDeleteWantsARow()
         RefusesIncompleteAndUnselected(Open(Of Bakhsh)("مشخصات بخش"), "Bakhsh")
     End Sub
+
+    <Fact>
+    Public Sub AWardWithAdmissionsIsKeptWithTheDatabasesError()
+        Dim ward = Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
+        Add("Paziresh", "idPaziresh", "idBakhsh", ward)
+        Dim form = Open(Of Bakhsh)("مشخصات بخش")
+        Dim grid = Find(Of DataGridView)(form, "DataGridView1")
+        SelectRow(grid, RowWith(grid, 0, ward))
+        Assert.Contains("fk_paziresh_bakhsh", Click(form, "btnDelete").Single())
+        Assert.Equal(1, Count("Bakhsh", "idBakhsh", ward))
+    End Sub
 End Class

@@ -20,7 +20,14 @@ Public Class PazireshTests
         Find(Of DateTimePicker)(form, "DateTarkhisDateTimePicker").Value = New Date(2026, 3, 10)
         Type(form, "NoOtaghTextBox", "12")
         Type(form, "NoTakhtTextBox", "3")
-        Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
+        ' The pickers show the dates as a Persian user's machine does.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fa-IR")
+        Try
+            Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Dim sql = "SELECT idPezeshk, idBakhsh, datePaziresh, dateTarkhis, NoOtagh, NoTakht FROM Paziresh WHERE idBimar = @p0"
         Assert.Equal({doctor, ward, New Date(2026, 3, 1), New Date(2026, 3, 10), "12", "3"}, Query(sql, patient).Rows(0).ItemArray)
 

@@ -47,13 +47,15 @@ Public MustInherit Class Screens
         Return shown.ToList()
     End Function
 
-    ' Types text into the grid's cell as a user does, then leaves the row, which commits it.
+    ' Types text into the grid's cell as a user does and ends the cell's edit, as a click on a
+    ' button does. The row stays in edit, since the user does not leave it: as .NET's grid does,
+    ' its DataRowView is put in edit first (Mono's grid writes the row at once).
     Protected Shared Sub EditCell(grid As DataGridView, row As DataGridViewRow, column As Integer, text As String)
         grid.CurrentCell = row.Cells(column)
+        CType(row.DataBoundItem, DataRowView).BeginEdit()
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
-        grid.BindingContext(grid.DataSource, grid.DataMember).EndCurrentEdit()
     End Sub
 
     ' Selects row as a click on its header does under Mono: the current cell stays on another
@@ -119,11 +121,15 @@ Public MustInherit Class Screens
         Assert.NotNull(RowWith(grid, 0, other))
     End Sub
 
-    ' An incomplete entry is refused and adds nothing; with no row selected, حذف asks for one.
+    ' An incomplete entry is refused, adds nothing and keeps what was typed; with no row selected,
+    ' حذف asks for one.
     Protected Sub RefusesIncompleteAndUnselected(form As Form, table As String)
         Dim before = Query("SELECT * FROM " & table).Rows.Count
+        Dim typed = Function() form.Controls.OfType(Of TextBox).Select(Function(box) box.Text).ToList()
+        Dim texts = typed()
         Assert.Equal({"مشخصات خود را کامل وارد نمایید"}, Click(form, "btnInsert"))
         Assert.Equal(before, Query("SELECT * FROM " & table).Rows.Count)
+        Assert.Equal(texts, typed())
         Find(Of DataGridView)(form, "DataGridView1").ClearSelection()
         Assert.Equal({"شما باید یک ردیف انتخاب کنید"}, Click(form, "btnDelete"))
     End Sub
