@@ -35,6 +35,9 @@ Public Class PazireshTests
         EditCell(grid, RowWith(grid, 1, patient), 6, "14")
         Click(form, "btnUpdate")
         Assert.Equal("14", Query(sql, patient).Rows(0)("NoOtagh"))
+        EditCell(grid, RowWith(grid, 1, patient), 3, "0")
+        Assert.Contains("fk_paziresh_bakhsh", Click(form, "btnUpdate").Single())
+        Assert.Equal(ward, Query(sql, patient).Rows(0)("idBakhsh"))
 
         Dim other = SelectRow(grid, RowWith(grid, 1, patient))
         Assert.Equal({"اطلاعات با موفقیت حذف شد"}, Click(form, "btnDelete"))
