@@ -31,8 +31,8 @@ Public Class Paziresh
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
         'conging
-        Dim cnBimar As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
-        Dim cmBimar As New SqlCommand
+        Dim cnPaziresh As New SqlConnection(My.MySettings.Default.BimarestanConnectionString)
+        Dim cmPaziresh As New SqlCommand
 
         'end config
         If NoOtaghTextBox.Text = "" OrElse NoTakhtTextBox.Text = "" Then
@@ -45,24 +45,24 @@ Public Class Paziresh
             Dim intAffectedRows As Integer
 
             Try
-                cnBimar.Open()
+                cnPaziresh.Open()
                 'set command
-                cmBimar.Connection = cnBimar
-                cmBimar.CommandText = " INSERT INTO Paziresh(idBimar, idPezeshk, idBakhsh, datePaziresh, dateTarkhis, NoOtagh, NoTakht)" & vbCrLf & _
+                cmPaziresh.Connection = cnPaziresh
+                cmPaziresh.CommandText = " INSERT INTO Paziresh(idBimar, idPezeshk, idBakhsh, datePaziresh, dateTarkhis, NoOtagh, NoTakht)" & vbCrLf & _
                 " VALUES(@idBimar, @idPezeshk, @idBakhsh, @datePaziresh, @dateTarkhis, @NoOtagh, @NoTakht)"
                 ' Needs a patient, doctor and ward selected, since SelectedValue is Nothing on an
                 ' empty combo.
-                cmBimar.Parameters.AddWithValue("@idBimar", cmbBimar.SelectedValue.ToString)
-                cmBimar.Parameters.AddWithValue("@idPezeshk", cmbPezeshk.SelectedValue.ToString)
-                cmBimar.Parameters.AddWithValue("@idBakhsh", cmbBakhsh.SelectedValue.ToString)
+                cmPaziresh.Parameters.AddWithValue("@idBimar", cmbBimar.SelectedValue.ToString)
+                cmPaziresh.Parameters.AddWithValue("@idPezeshk", cmbPezeshk.SelectedValue.ToString)
+                cmPaziresh.Parameters.AddWithValue("@idBakhsh", cmbBakhsh.SelectedValue.ToString)
                 ' The pickers' dates are sent, not their display text, which SQL Server can't read in
                 ' every culture; the time of day, which the pickers don't show, is left out.
-                cmBimar.Parameters.AddWithValue("@datePaziresh", DatePazireshDateTimePicker.Value.Date)
-                cmBimar.Parameters.AddWithValue("@dateTarkhis", DateTarkhisDateTimePicker.Value.Date)
-                cmBimar.Parameters.AddWithValue("@NoOtagh", NoOtaghTextBox.Text)
-                cmBimar.Parameters.AddWithValue("@NoTakht", NoTakhtTextBox.Text)
+                cmPaziresh.Parameters.AddWithValue("@datePaziresh", DatePazireshDateTimePicker.Value.Date)
+                cmPaziresh.Parameters.AddWithValue("@dateTarkhis", DateTarkhisDateTimePicker.Value.Date)
+                cmPaziresh.Parameters.AddWithValue("@NoOtagh", NoOtaghTextBox.Text)
+                cmPaziresh.Parameters.AddWithValue("@NoTakht", NoTakhtTextBox.Text)
                 'execute command
-                intAffectedRows = cmBimar.ExecuteNonQuery()
+                intAffectedRows = cmPaziresh.ExecuteNonQuery()
                 If intAffectedRows > 0 Then
                     MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
                 End If
@@ -71,7 +71,7 @@ Public Class Paziresh
                 Exit Sub
             Finally
                 'close connection
-                cnBimar.Close()
+                cnPaziresh.Close()
             End Try
             'end insert
         End If
