@@ -23,6 +23,7 @@ Public Class BakhshTests
 
     <Fact>
     Public Sub AWardWithAdmissionsIsKeptWithTheDatabasesError()
+        Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
         Dim ward = Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
         Add("Paziresh", "idPaziresh", "idBakhsh", ward)
         Dim form = Open(Of Bakhsh)("مشخصات بخش")
