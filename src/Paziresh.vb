@@ -22,6 +22,9 @@ Public Class Paziresh
         ' Doctors load into a separate dataset, with name and family joined as namePezeshk for
         ' display.
         sdaPezeshk.Fill(DsPezeshk1)
+        cmbBimar.SelectedIndex = BimarBindingSource.Position
+        cmbPezeshk.SelectedIndex = PezeshkBindingSource.Position
+        cmbBakhsh.SelectedIndex = BakhshBindingSource.Position
 
     End Sub
 

@@ -4,6 +4,8 @@ Public Class ServiceBimar
         Me.Bimar_ServiceTableAdapter.Fill(Me.BimarestanDataSet.Bimar_Service)
         Me.ServiceTableAdapter.Fill(Me.BimarestanDataSet.Service)
         Me.BimarTableAdapter.Fill(Me.BimarestanDataSet.Bimar)
+        cmbBimar.SelectedIndex = BimarBindingSource.Position
+        cmbService.SelectedIndex = ServiceBindingSource.Position
 
     End Sub
 

@@ -46,6 +46,21 @@ Public Class PazireshTests
     End Sub
 
     <Fact>
+    Public Sub AnAdmissionOfThePatientDoctorAndWardShownIsStored()
+        For i = 1 To 2
+            Add("Bimar", "idBimar", "name", Unique("patient-"))
+            Add("Pezeshk", "idPezeshk", "name, family", Unique("doctor-"), "Ahmadi")
+            Add("Bakhsh", "idBakhsh", "name", Unique("ward-"))
+        Next
+        Dim form = Open(Of Paziresh)("پرونده بیمار")
+        Dim room = Unique("room-")
+        Type(form, "NoOtaghTextBox", room)
+        Type(form, "NoTakhtTextBox", "4")
+        Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
+        Assert.Equal(ShownIds(form, "cmbBimar", "cmbPezeshk", "cmbBakhsh"), Query("SELECT idBimar, idPezeshk, idBakhsh FROM Paziresh WHERE NoOtagh = @p0", room).Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyBedIsRefusedAndDeleteWantsARow()
         Dim form = Open(Of Paziresh)("پرونده بیمار")
         Type(form, "NoOtaghTextBox", "12")

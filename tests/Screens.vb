@@ -68,6 +68,14 @@ Public MustInherit Class Screens
         Return other.Cells(0).Value
     End Function
 
+    ' The ids of the items that the combo boxes show: their BindingSources' current rows.
+    Protected Shared Function ShownIds(form As Form, ParamArray names() As String) As Object()
+        Return names.Select(Function(name)
+                                Dim combo = Find(Of ComboBox)(form, name)
+                                Return CType(CType(combo.DataSource, BindingSource).Current, DataRowView)(combo.ValueMember)
+                            End Function).ToArray()
+    End Function
+
     Protected Shared Function RowWith(grid As DataGridView, column As Integer, value As Object) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).SingleOrDefault(Function(r) Equals(r.Cells(column).Value, value))
     End Function

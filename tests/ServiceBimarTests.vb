@@ -29,6 +29,19 @@ Public Class ServiceBimarTests
     End Sub
 
     <Fact>
+    Public Sub AServiceOfThePatientAndServiceShownIsStored()
+        For i = 1 To 2
+            Add("Bimar", "idBimar", "name", Unique("patient-"))
+            Add("Service", "idService", "name", Unique("service-"))
+        Next
+        Dim form = Open(Of ServiceBimar)("سرویس بیماران")
+        Dim cost = Unique("")
+        Type(form, "HazineTextBox", cost)
+        Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
+        Assert.Equal(ShownIds(form, "cmbBimar", "cmbService"), Query("SELECT idBimar, idService FROM Bimar_Service WHERE Hazine = @p0", cost).Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyCostIsRefusedAndDeleteWantsARow()
         RefusesIncompleteAndUnselected(Open(Of ServiceBimar)("سرویس بیماران"), "Bimar_Service")
     End Sub
