@@ -35,7 +35,7 @@ Public Class ServiceBimarTests
             Add("Service", "idService", "name", Unique("service-"))
         Next
         Dim form = Open(Of ServiceBimar)("سرویس بیماران")
-        Dim cost = Unique("")
+        Dim cost = CStr(New Random().Next(1000, 1000000))
         Type(form, "HazineTextBox", cost)
         Assert.Equal({"اطلاعات با موفقیت به ثبت رسید"}, Click(form, "btnInsert"))
         Assert.Equal(ShownIds(form, "cmbBimar", "cmbService"), Query("SELECT idBimar, idService FROM Bimar_Service WHERE Hazine = @p0", cost).Rows(0).ItemArray)
